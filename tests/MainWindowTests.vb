@@ -1,28 +1,30 @@
 Public Class MainWindowTests
+    Implements IDisposable
+
+    Private ReadOnly window As MainWindow = StartWindow()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        window.Dispose()
+    End Sub
 
     <Fact>
     Public Sub StartShowsHeaderAndStoppedState()
-        Dim window = StartWindow()
         Assert.StartsWith("■ PelmeRen", window.InfoBoxtxt.Text)
         Assert.Equal("■停止", window.PlayStat.Text)
         Assert.Equal("--:--/--:--", window.Playtime.Text)
-        window.Close()
     End Sub
 
     <Fact>
     Public Sub TranslucencyTogglesBetweenOpaqueAndLevel()
-        Dim window = StartWindow()
         Assert.Equal(1.0, window.Opacity)
         window.ウィンドウの半透明GToolStripMenuItem.PerformClick()
         Assert.Equal(0.7, window.Opacity, 3)
         window.ウィンドウの半透明GToolStripMenuItem.PerformClick()
         Assert.Equal(1.0, window.Opacity)
-        window.Close()
     End Sub
 
     <Fact>
     Public Sub SettingsOkSetsNextLevelAndCancelKeepsIt()
-        Dim window = StartWindow()
         window.設定OToolStripMenuItem.PerformClick()
         Dim dialog = Global.PelmeRen.My.MyProject.Forms.Optiondialog
         Assert.Equal(7D, dialog.GlassLvUpDown.Value)
@@ -39,24 +41,20 @@ Public Class MainWindowTests
 
         window.ウィンドウの半透明GToolStripMenuItem.PerformClick()
         Assert.Equal(0.3, window.Opacity, 3)
-        window.Close()
     End Sub
 
     <Fact>
     Public Sub VersionInfoShowsAssemblyVersion()
-        Dim window = StartWindow()
         window.バージョン情報ToolStripMenuItem.PerformClick()
         Dim about = Global.PelmeRen.My.MyProject.Forms.VersionInfo
         Assert.True(about.Visible)
         Assert.Equal("バージョン " & GetType(MainWindow).Assembly.GetName().Version.ToString(), about.VersionLabel.Text)
         about.OKButton.PerformClick()
         Assert.True(about.IsDisposed)
-        window.Close()
     End Sub
 
     <Fact>
     Public Sub ExitClosesWindow()
-        Dim window = StartWindow()
         window.終了ToolStripMenuItem.PerformClick()
         Assert.True(window.IsDisposed)
     End Sub
