@@ -141,11 +141,10 @@ Public Class MainWindow
             Exit Sub
         End If
         PrintName1 = IO.Path.GetFileNameWithoutExtension(FilesName)
-        PrintName2 = IO.Path.GetExtension(FilesName)
+        PrintName2 = IO.Path.GetExtension(FilesName).ToLowerInvariant()
         ' GetFullPath resolves a relative name against the current directory.
         PrintName3 = IO.Path.GetFullPath(FilesName)
 
-        ' These comparisons are case-sensitive, so ".WAV" ends up as 不明.
         If PrintName2 = ".wav" Then
             ' Windows Wave シーケンス
             FileExtension = "Wave サウンド"
@@ -230,9 +229,8 @@ Public Class MainWindow
     Private Sub PlayMedia()
         PlayStat.Text = "♪再生中..."
         PlayingFile.Text = PrintName1
-        ' Str puts a space before positive numbers, and the length is in seconds rather than
-        ' mm:ss. For example, 183.5 shows as "00:00/ 183.5".
-        Playtime.Text = "00:00/" & Str(GetLength(Fname))
+        Dim LengthSec As Integer = Int(GetLength(Fname))
+        Playtime.Text = "00:00/" & Format(LengthSec \ 60, "00") & ":" & Format(LengthSec Mod 60, "00")
         ' The sound is chosen by the "Music" alias, so OpenMedia must already have run.
         PlaySound(ofd.FileName, repeatmode)
     End Sub
