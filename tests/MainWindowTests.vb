@@ -1,11 +1,5 @@
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Private ReadOnly window As MainWindow = StartWindow()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        window.Dispose()
-    End Sub
+    Inherits WindowTest
 
     <Fact>
     Public Sub StartShowsHeaderAndStoppedState()

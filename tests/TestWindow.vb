@@ -1,13 +1,25 @@
 ''' <summary>
-''' Starts MainWindow as the program does, through its default instance, and drives its open dialog.
+''' Each test starts MainWindow as the program does, through its default instance, and closes it
+''' when it ends.
+''' </summary>
+Public MustInherit Class WindowTest
+    Implements IDisposable
+
+    Protected ReadOnly window As MainWindow = Global.PelmeRen.My.MyProject.Forms.MainWindow
+
+    Protected Sub New()
+        window.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        window.Dispose()
+    End Sub
+End Class
+
+''' <summary>
+''' Writes sound files and drives MainWindow's open dialog.
 ''' </summary>
 Friend Module TestWindow
-
-    Function StartWindow() As MainWindow
-        Dim window = Global.PelmeRen.My.MyProject.Forms.MainWindow
-        window.Show()
-        Return window
-    End Function
 
     ''' <summary>Writes a silent 8 kHz, 8-bit mono WAVE file of the given length.</summary>
     Function WriteWave(ByVal name As String, ByVal milliseconds As Integer) As String
