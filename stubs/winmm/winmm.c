@@ -64,7 +64,7 @@ static void next_word(const char **s, char *out, size_t len)
     *s = *end == '"' ? end + 1 : end;
 }
 
-static int command(const char *cmd, char *ret, int64_t ret_len)
+static int command(const char *cmd, char *ret, uint32_t ret_len)
 {
     char verb[32], name[4096], word[256], alias[256];
     uint64_t ms;
@@ -101,12 +101,12 @@ static int command(const char *cmd, char *ret, int64_t ret_len)
         if (wave_length_ms(open_path, &ms))
             return ERR_CANNOT_DETERMINE_LENGTH;
         if (ret && ret_len > 0)
-            snprintf(ret, (size_t)ret_len, "%llu", (unsigned long long)ms);
+            snprintf(ret, ret_len, "%llu", (unsigned long long)ms);
     }
     return 0;
 }
 
-int64_t mciSendStringA(const char *cmd, char *ret, int64_t ret_len, int64_t callback)
+int32_t mciSendStringA(const char *cmd, char *ret, uint32_t ret_len, intptr_t callback)
 {
     int result = command(cmd ? cmd : "", ret, ret_len);
     (void)callback;
