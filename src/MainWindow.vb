@@ -255,6 +255,10 @@ Public Class MainWindow
     ''' </summary>
     Private Sub MusicPlay()
 
+        ' A sound that has played to its end is stopped again, so play starts it from 0.
+        RetBuffer = Space(128)
+        mciSendString("status Music mode", RetBuffer, Len(RetBuffer), 0)
+        If Pmode = 2 And RetBuffer.StartsWith("stopped") Then Pmode = 0
         If Pmode = 0 Then
             PlayMedia()
             Pmode = 2

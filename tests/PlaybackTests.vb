@@ -45,6 +45,15 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
+    Public Sub PlayAfterTheEndStartsOver()
+        OpenWithDialog(window.開くOToolStripMenuItem, WriteWave("short.wav", 100))
+        window.再生.PerformClick()
+        Threading.Thread.Sleep(300)
+        window.再生.PerformClick()
+        Assert.Equal("♪再生中...", window.PlayStat.Text)
+    End Sub
+
+    <Fact>
     Public Sub TypeIgnoresCaseOfExtension()
         OpenWithDialog(window.開くOToolStripMenuItem, WriteWave("UPPER.WAV", 1000))
         Assert.Contains("ファイルの種類：Wave サウンド", window.InfoBoxtxt.Text)

@@ -1,10 +1,12 @@
 /* Stand-in for winmm.dll, which can't be had here: mciSendStringA, the one function that
  * MainWindow calls, for a single open sound under the alias it gives. It plays no sound; it keeps
- * the state the commands set, reads a WAVE file's length from its header, and writes each command
- * and its result on stderr. Built as libwinmm.so, which Mono finds for "winmm.dll". */
+ * the state the commands set and times the playing on the clock, so that a WAVE file stops at the
+ * length read from its header unless it repeats, and writes each command and its result on stderr. Built as libwinmm.so, which Mono finds for "winmm.dll". */
 #include <stdint.h>
 #include <stdio.h>
+#include <stdlib.h>
 #include <string.h>
+#include <time.h>
 
 #define ERR_UNRECOGNIZED_COMMAND 261
 #define ERR_INVALID_DEVICE_NAME 263
@@ -14,6 +16,17 @@
 
 static char open_path[4096];
 static char open_alias[256];
+static enum { STOPPED, PAUSED, PLAYING } mode;
+static const char *mode_names[] = { "stopped", "paused", "playing" };
+static int repeat;
+static uint64_t played_ms, started_ms; /* position at the last play or resume, and its time */
+
+static uint64_t now_ms(void)
+{
+    struct timespec t;
+    clock_gettime(CLOCK_MONOTONIC, &t);
+    return (uint64_t)t.tv_sec * 1000 + (uint64_t)t.tv_nsec / 1000000;
+}
 
 /* Reads the data size and the bytes per second of a RIFF WAVE file; returns 0 on success. */
 static int wave_length_ms(const char *path, uint64_t *ms)
@@ -42,6 +55,20 @@ static int wave_length_ms(const char *path, uint64_t *ms)
     }
     fclose(f);
     return -1;
+}
+
+/* Brings the position up to now; a sound that is not repeated stops at its end. */
+static void update(void)
+{
+    uint64_t length;
+    if (mode != PLAYING)
+        return;
+    played_ms += now_ms() - started_ms;
+    started_ms = now_ms();
+    if (!repeat && !wave_length_ms(open_path, &length) && played_ms >= length) {
+        played_ms = length;
+        mode = STOPPED;
+    }
 }
 
 /* Takes a word, or a quoted string, from *s into out and moves *s past it. */
@@ -83,6 +110,8 @@ static int command(const char *cmd, char *ret, uint32_t ret_len)
         fclose(f);
         snprintf(open_path, sizeof open_path, "%s", name);
         snprintf(open_alias, sizeof open_alias, "%s", alias);
+        mode = STOPPED;
+        played_ms = 0;
         return 0;
     }
     if (!strcmp(verb, "close") && !strcmp(name, "all")) {
@@ -94,14 +123,41 @@ static int command(const char *cmd, char *ret, uint32_t ret_len)
         return ERR_UNRECOGNIZED_COMMAND;
     if (!open_alias[0] || strcmp(name, open_alias))
         return ERR_INVALID_DEVICE_NAME;
+    update();
     if (!strcmp(verb, "status")) {
         next_word(&cmd, word, sizeof word);
+        if (!strcmp(word, "mode")) {
+            if (ret && ret_len > 0)
+                snprintf(ret, ret_len, "%s", mode_names[mode]);
+            return 0;
+        }
         if (strcmp(word, "length"))
             return ERR_UNRECOGNIZED_COMMAND;
         if (wave_length_ms(open_path, &ms))
             return ERR_CANNOT_DETERMINE_LENGTH;
         if (ret && ret_len > 0)
             snprintf(ret, ret_len, "%llu", (unsigned long long)ms);
+    } else if (!strcmp(verb, "play")) {
+        repeat = 0;
+        for (next_word(&cmd, word, sizeof word); word[0]; next_word(&cmd, word, sizeof word)) {
+            if (!strcmp(word, "from")) {
+                next_word(&cmd, word, sizeof word);
+                played_ms = strtoull(word, NULL, 10);
+            } else if (!strcmp(word, "repeat")) {
+                repeat = 1;
+            } else {
+                return ERR_UNRECOGNIZED_COMMAND;
+            }
+        }
+        mode = PLAYING;
+        started_ms = now_ms();
+    } else if (!strcmp(verb, "resume") && mode == PAUSED) {
+        mode = PLAYING;
+        started_ms = now_ms();
+    } else if (!strcmp(verb, "pause") && mode == PLAYING) {
+        mode = PAUSED;
+    } else if (!strcmp(verb, "stop")) {
+        mode = STOPPED;
     }
     return 0;
 }
