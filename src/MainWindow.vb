@@ -61,8 +61,8 @@ Public Class MainWindow
         Dim RRR As String
         Dim ret As String
         If RMode = 1 Then
-            cmd = PlayCmd
-            RRR = PlayCmd2
+            cmd = PlayCmd & PlayCmd2
+            RRR = ""
             mciSendString(cmd, RRR, 0, 0)
         Else
             RRR = PlayCmd

@@ -54,6 +54,16 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
+    Public Sub RepeatedSoundPlaysOn()
+        OpenWithDialog(window.開くOToolStripMenuItem, WriteWave("short.wav", 100))
+        window.有効ToolStripMenuItem.PerformClick()
+        window.再生.PerformClick()
+        Threading.Thread.Sleep(300)
+        window.再生.PerformClick()
+        Assert.Equal("一時停止", window.PlayStat.Text)
+    End Sub
+
+    <Fact>
     Public Sub TypeIgnoresCaseOfExtension()
         OpenWithDialog(window.開くOToolStripMenuItem, WriteWave("UPPER.WAV", 1000))
         Assert.Contains("ファイルの種類：Wave サウンド", window.InfoBoxtxt.Text)
