@@ -1,7 +1,8 @@
 /* Stand-in for winmm.dll, which can't be had here: mciSendStringA, the one function that
  * MainWindow calls, for a single open sound under the alias it gives. It plays no sound; it keeps
  * the state the commands set and times the playing on the clock, so that a WAVE file stops at the
- * length read from its header unless it repeats, and writes each command and its result on stderr. Built as libwinmm.so, which Mono finds for "winmm.dll". */
+ * length read from its header unless it repeats, and writes each command and its result on
+ * stderr. Built as libwinmm.so, which Mono finds for "winmm.dll". */
 #include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
@@ -14,12 +15,12 @@
 #define ERR_FILE_NOT_FOUND 275
 #define ERR_DUPLICATE_ALIAS 289
 
-static char open_path[4096];
 static char open_alias[256];
+static int length_known; /* whether length_ms was read from the open file's WAVE header */
 static enum { STOPPED, PAUSED, PLAYING } mode;
 static const char *mode_names[] = { "stopped", "paused", "playing" };
 static int repeat;
-static uint64_t played_ms, started_ms; /* position at the last play or resume, and its time */
+static uint64_t length_ms, played_ms, started_ms; /* position at the last play or resume, and its time */
 
 static uint64_t now_ms(void)
 {
@@ -60,13 +61,14 @@ static int wave_length_ms(const char *path, uint64_t *ms)
 /* Brings the position up to now; a sound that is not repeated stops at its end. */
 static void update(void)
 {
-    uint64_t length;
+    uint64_t now;
     if (mode != PLAYING)
         return;
-    played_ms += now_ms() - started_ms;
-    started_ms = now_ms();
-    if (!repeat && !wave_length_ms(open_path, &length) && played_ms >= length) {
-        played_ms = length;
+    now = now_ms();
+    played_ms += now - started_ms;
+    started_ms = now;
+    if (!repeat && length_known && played_ms >= length_ms) {
+        played_ms = length_ms;
         mode = STOPPED;
     }
 }
@@ -94,7 +96,6 @@ static void next_word(const char **s, char *out, size_t len)
 static int command(const char *cmd, char *ret, uint32_t ret_len)
 {
     char verb[32], name[4096], word[256], alias[256];
-    uint64_t ms;
     FILE *f;
     next_word(&cmd, verb, sizeof verb);
     next_word(&cmd, name, sizeof name);
@@ -108,7 +109,7 @@ static int command(const char *cmd, char *ret, uint32_t ret_len)
         if (!(f = fopen(name, "rb")))
             return ERR_FILE_NOT_FOUND;
         fclose(f);
-        snprintf(open_path, sizeof open_path, "%s", name);
+        length_known = !wave_length_ms(name, &length_ms);
         snprintf(open_alias, sizeof open_alias, "%s", alias);
         mode = STOPPED;
         played_ms = 0;
@@ -133,10 +134,10 @@ static int command(const char *cmd, char *ret, uint32_t ret_len)
         }
         if (strcmp(word, "length"))
             return ERR_UNRECOGNIZED_COMMAND;
-        if (wave_length_ms(open_path, &ms))
+        if (!length_known)
             return ERR_CANNOT_DETERMINE_LENGTH;
         if (ret && ret_len > 0)
-            snprintf(ret, ret_len, "%llu", (unsigned long long)ms);
+            snprintf(ret, ret_len, "%llu", (unsigned long long)length_ms);
     } else if (!strcmp(verb, "play")) {
         repeat = 0;
         for (next_word(&cmd, word, sizeof word); word[0]; next_word(&cmd, word, sizeof word)) {
