@@ -44,23 +44,16 @@ Public Class PlaybackTests
         Assert.Equal("00:00/00:02", window.Playtime.Text)
     End Sub
 
-    <Fact>
-    Public Sub PlayAfterTheEndStartsOver()
+    <Theory>
+    <InlineData(False, "♪再生中...")>
+    <InlineData(True, "一時停止")>
+    Public Sub PlayAfterTheEndStartsOverUnlessRepeated(ByVal repeated As Boolean, ByVal expected As String)
         OpenWithDialog(window.開くOToolStripMenuItem, WriteWave("short.wav", 100))
+        If repeated Then window.有効ToolStripMenuItem.PerformClick()
         window.再生.PerformClick()
         Threading.Thread.Sleep(300)
         window.再生.PerformClick()
-        Assert.Equal("♪再生中...", window.PlayStat.Text)
-    End Sub
-
-    <Fact>
-    Public Sub RepeatedSoundPlaysOn()
-        OpenWithDialog(window.開くOToolStripMenuItem, WriteWave("short.wav", 100))
-        window.有効ToolStripMenuItem.PerformClick()
-        window.再生.PerformClick()
-        Threading.Thread.Sleep(300)
-        window.再生.PerformClick()
-        Assert.Equal("一時停止", window.PlayStat.Text)
+        Assert.Equal(expected, window.PlayStat.Text)
     End Sub
 
     <Fact>
