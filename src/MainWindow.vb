@@ -58,16 +58,15 @@ Public Class MainWindow
         Dim PlayCmd As String = "play ""Music"" from 0"
         Dim PlayCmd2 As String = " repeat" '[repeat]を ["]の後ろに入れると繰り返し再生
         Dim cmd As String
-        Dim RRR As String
         Dim ret As String
         If RMode = 1 Then
             cmd = PlayCmd & PlayCmd2
-            RRR = ""
-            mciSendString(cmd, RRR, 0, 0)
+            ret = ""
+            mciSendString(cmd, ret, 0, 0)
         Else
-            RRR = PlayCmd
-            cmd = ""
-            mciSendString(RRR, cmd, 0, 0)
+            cmd = PlayCmd
+            ret = ""
+            mciSendString(cmd, ret, 0, 0)
         End If
     End Sub
 
