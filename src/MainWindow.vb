@@ -79,20 +79,16 @@ Public Class MainWindow
 
     Private Sub PauseSound(ByVal FileName As String)
         Dim PauseCmd As String = "pause Music"
-        Dim cmd As String
         Dim ret As String
-        cmd = String.Format(PauseCmd, FileName)
         ret = ""
-        mciSendString(cmd, ret, 0, 0)
+        mciSendString(PauseCmd, ret, 0, 0)
     End Sub
 
     Private Sub ResumeSound(ByVal FileName As String)
         Dim ResumeCmd As String = "resume Music"
-        Dim cmd As String
         Dim ret As String
-        cmd = String.Format(ResumeCmd, FileName)
         ret = ""
-        mciSendString(cmd, ret, 0, 0)
+        mciSendString(ResumeCmd, ret, 0, 0)
     End Sub
 
     Private Function GetLength(ByVal FileName As String) As Double
@@ -110,11 +106,9 @@ Public Class MainWindow
 
     Private Sub ClosesoundALL()
         Dim ClosesCmd As String = "close all"
-        Dim cmd As String
         Dim ret As String
-        cmd = String.Format(ClosesCmd, cmd)
         ret = ""
-        mciSendString(cmd, ret, 0, 0)
+        mciSendString(ClosesCmd, ret, 0, 0)
     End Sub
 
     Private Sub onswitchrepeat()
