@@ -22,14 +22,14 @@ Public Class MainWindow
     ''' </summary>
     Dim repeatmode As Integer '繰り返しモード
     Public WindowGlassLv As Integer 'ウィンドウの透明度 整数値(単位なし)
-    Dim MessageHead As String '音楽名表示メッセージの「Printmassage」の冒頭の値を格納する変数
+    Dim MessageHead As String '音楽名表示メッセージの「Printmessage」の冒頭の値を格納する変数
     Dim FilesName As String 'ファイル名(フルパス必须)
-    Dim PrintName1 As String '拡張子抜きのファイル名
-    Dim PrintName2 As String '拡張子
-    Dim PrintName3 As String 'フルパス
-    Dim Printmassage As String '音楽名表示メッセージ
+    Dim PrintName As String '拡張子抜きのファイル名
+    Dim PrintExtension As String '拡張子
+    Dim PrintPath As String 'フルパス
+    Dim Printmessage As String '音楽名表示メッセージ
     Dim Printmeshead As String ' printmessageの頭部分変数
-    Dim FileExtension As String '拡張子名
+    Dim FileTypeName As String 'ファイルの種類名
     '再生中の音楽の各パラメータ
     Dim RetBuffer As String 'バッファー
     Dim MCICommandString As String 'MCIコマンド
@@ -124,44 +124,44 @@ Public Class MainWindow
     ''' no-file message instead.
     ''' </summary>
     Private Sub MesFileName(ByVal Filename As String)
-        Printmassage = MessageHead & "ファイル名表示エラー1"
-        InfoBoxtxt.Text = Printmassage
+        Printmessage = MessageHead & "ファイル名表示エラー1"
+        InfoBoxtxt.Text = Printmessage
         FilesName = Filename
         If FilesName = "" Then
             Printmeshead = MessageHead
-            Printmassage = Printmeshead & "現在開いているファイルはありません。"
-            InfoBoxtxt.Text = Printmassage
+            Printmessage = Printmeshead & "現在開いているファイルはありません。"
+            InfoBoxtxt.Text = Printmessage
             Exit Sub
         End If
-        PrintName1 = IO.Path.GetFileNameWithoutExtension(FilesName)
-        PrintName2 = IO.Path.GetExtension(FilesName).ToLowerInvariant()
+        PrintName = IO.Path.GetFileNameWithoutExtension(FilesName)
+        PrintExtension = IO.Path.GetExtension(FilesName).ToLowerInvariant()
         ' GetFullPath resolves a relative name against the current directory.
-        PrintName3 = IO.Path.GetFullPath(FilesName)
+        PrintPath = IO.Path.GetFullPath(FilesName)
 
-        If PrintName2 = ".wav" Then
+        If PrintExtension = ".wav" Then
             ' Windows Wave シーケンス
-            FileExtension = "Wave サウンド"
+            FileTypeName = "Wave サウンド"
         Else
-            If PrintName2 = "mp3" Then
-                FileExtension = "MPEG Layer 3 オーディオ"
+            If PrintExtension = "mp3" Then
+                FileTypeName = "MPEG Layer 3 オーディオ"
             Else
-                If PrintName2 = ".mid" Then
+                If PrintExtension = ".mid" Then
                     ' Musical Instrument Digital Interface シーケンス
-                    FileExtension = "Musical Instrument Digital Interface シーケンス"
+                    FileTypeName = "Musical Instrument Digital Interface シーケンス"
                 Else
 
-                    If PrintName2 = ".mp3" Then
+                    If PrintExtension = ".mp3" Then
                         ' MPEG Layer 3 オーディオファイル
-                        FileExtension = "MPEG Layer 3 オーディオ"
+                        FileTypeName = "MPEG Layer 3 オーディオ"
                     Else
-                        If PrintName2 = ".wma" Then
+                        If PrintExtension = ".wma" Then
                             ' Windows Media オーディオファイル
-                            FileExtension = "Windows Media オーディオファイル"
+                            FileTypeName = "Windows Media オーディオファイル"
                         Else
-                            If PrintName2 = ".exe" Then
-                                FileExtension = "何でアプリケーションなんて開いてんですか（-д- ）"
+                            If PrintExtension = ".exe" Then
+                                FileTypeName = "何でアプリケーションなんて開いてんですか（-д- ）"
                             Else
-                                FileExtension = "不明"
+                                FileTypeName = "不明"
                             End If
 
                         End If
@@ -175,15 +175,15 @@ Public Class MainWindow
         End If
 
         Printmeshead = MessageHead
-        Printmassage = Printmeshead & "ファイル名：" & PrintName1 & vbCrLf & "ファイルの種類：" & FileExtension & vbCrLf & vbCrLf & "パス：" & PrintName3
+        Printmessage = Printmeshead & "ファイル名：" & PrintName & vbCrLf & "ファイルの種類：" & FileTypeName & vbCrLf & vbCrLf & "パス：" & PrintPath
 
         ' An unknown type together with an empty name also counts as no file open.
-        If FileExtension = "不明" And PrintName1 = "" Then
-            Printmassage = Printmeshead & "現在開いているファイルはありません。"
+        If FileTypeName = "不明" And PrintName = "" Then
+            Printmessage = Printmeshead & "現在開いているファイルはありません。"
         End If
 
 
-        InfoBoxtxt.Text = Printmassage
+        InfoBoxtxt.Text = Printmessage
 
     End Sub
 
@@ -221,7 +221,7 @@ Public Class MainWindow
 
     Private Sub PlayMedia()
         PlayStat.Text = "♪再生中..."
-        PlayingFile.Text = PrintName1
+        PlayingFile.Text = PrintName
         Dim LengthSec As Integer = Int(GetLength(Fname))
         Playtime.Text = "00:00/" & Format(LengthSec \ 60, "00") & ":" & Format(LengthSec Mod 60, "00")
         ' The sound is chosen by the "Music" alias, so OpenMedia must already have run.
