@@ -293,7 +293,7 @@ Public Class MainWindow
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 再生.Click
+    Private Sub 再生_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 再生.Click
         MusicPlay()
     End Sub
 
@@ -323,7 +323,7 @@ Public Class MainWindow
 
     End Sub
 
-    Private Sub ツールTTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ツールTToolStripMenuItem.Click
+    Private Sub ツールTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ツールTToolStripMenuItem.Click
 
     End Sub
 
@@ -353,7 +353,7 @@ Public Class MainWindow
 
     End Sub
 
-    Private Sub 有効TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 有効ToolStripMenuItem.Click
+    Private Sub 有効ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 有効ToolStripMenuItem.Click
         onswitchrepeat()
     End Sub
 
@@ -401,7 +401,7 @@ Public Class MainWindow
         CloseApplication()
     End Sub
 
-    Private Sub Window1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainWindow_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Fname = "" 'フルパスを空
         WindowGlassLv = 7
         PlayStat.Text = "■停止"
