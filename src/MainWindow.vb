@@ -61,13 +61,11 @@ Public Class MainWindow
         Dim ret As String
         If RMode = 1 Then
             cmd = PlayCmd & PlayCmd2
-            ret = ""
-            mciSendString(cmd, ret, 0, 0)
         Else
             cmd = PlayCmd
-            ret = ""
-            mciSendString(cmd, ret, 0, 0)
         End If
+        ret = ""
+        mciSendString(cmd, ret, 0, 0)
     End Sub
 
     Private Sub StopSound(ByVal FileName As String)
