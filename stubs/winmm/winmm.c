@@ -29,18 +29,13 @@ static uint64_t now_ms(void)
     return (uint64_t)t.tv_sec * 1000 + (uint64_t)t.tv_nsec / 1000000;
 }
 
-/* Reads the data size and the bytes per second of a RIFF WAVE file; returns 0 on success. */
-static int wave_length_ms(const char *path, uint64_t *ms)
+/* Reads the data size and the bytes per second of an open RIFF WAVE file; returns 0 on success. */
+static int wave_length_ms(FILE *f, uint64_t *ms)
 {
     unsigned char head[12], chunk[8], fmt[16];
     uint32_t size, byte_rate = 0;
-    FILE *f = fopen(path, "rb");
-    if (!f)
+    if (fread(head, 1, 12, f) != 12 || memcmp(head, "RIFF", 4) || memcmp(head + 8, "WAVE", 4))
         return -1;
-    if (fread(head, 1, 12, f) != 12 || memcmp(head, "RIFF", 4) || memcmp(head + 8, "WAVE", 4)) {
-        fclose(f);
-        return -1;
-    }
     while (fread(chunk, 1, 8, f) == 8) {
         size = chunk[4] | chunk[5] << 8 | chunk[6] << 16 | (uint32_t)chunk[7] << 24;
         if (!memcmp(chunk, "fmt ", 4) && size >= 16 && fread(fmt, 1, 16, f) == 16) {
@@ -48,13 +43,11 @@ static int wave_length_ms(const char *path, uint64_t *ms)
             fseek(f, size - 16 + (size & 1), SEEK_CUR);
         } else if (!memcmp(chunk, "data", 4) && byte_rate) {
             *ms = (uint64_t)size * 1000 / byte_rate;
-            fclose(f);
             return 0;
         } else {
             fseek(f, size + (size & 1), SEEK_CUR);
         }
     }
-    fclose(f);
     return -1;
 }
 
@@ -108,8 +101,8 @@ static int command(const char *cmd, char *ret, uint32_t ret_len)
             return ERR_DUPLICATE_ALIAS;
         if (!(f = fopen(name, "rb")))
             return ERR_FILE_NOT_FOUND;
+        length_known = !wave_length_ms(f, &length_ms);
         fclose(f);
-        length_known = !wave_length_ms(name, &length_ms);
         snprintf(open_alias, sizeof open_alias, "%s", alias);
         mode = STOPPED;
         played_ms = 0;
